@@ -1,0 +1,63 @@
+Public Class FormFormula
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Form1.Enabled = True
+        Me.Close()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If FormulaComboBox.Text = "" Then
+            MsgBox("Debe introducir una fórmula")
+        Else
+            'meto la fórmula en la tabla de fórmulas
+            Dim existe As Boolean?, z As Boolean?
+            Dim y As Integer?
+            Dim x As Integer = 0
+
+
+            y = FormulasTableAdapter.AveriguarSiExisteFormula(FormulaComboBox.Text)
+            ' The second = is a comparison, so z is True only when the lookup returns 0; a Nothing
+            ' result makes z Nothing and skips the insert.
+            z = y = x
+            existe = z
+            If existe = True Then
+                FormulasTableAdapter.NuevaFormula(FormulaComboBox.Text)
+            End If
+
+            ' This updates the measure in the row currently selected in Form1's grid, keyed by
+            ' that row's first cell.
+            Form1.PrincipalTableAdapter.ActualizarFormula(FormulaComboBox.Text, Form1.datag_principal1.CurrentRow.Cells(0).Value)
+            ' The table is refilled so Form1's grid shows the updated formula.
+            Form1.PrincipalTableAdapter.Fill(Form1.RentaPRLDataSet.principal)
+
+            'actualizo la retabilidad
+            rentabilidad()
+            Form1.Enabled = True
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub FormFormula_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.FormulasTableAdapter.Fill(Me.RentaPRLDataSet.Formulas)
+        ' Text is bound to the list, so loading would show the first formula; clearing it makes
+        ' the user pick or type one.
+        FormulaComboBox.Text = ""
+    End Sub
+
+    Private Sub FormulasBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Validate()
+        Me.FormulasBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.RentaPRLDataSet)
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If FormulaComboBox.SelectedValue = -1 Then
+            MsgBox("Debe seleccionar una fórmula para poder borrarla")
+        Else
+            FormulasTableAdapter.BorrarFormula(FormulaComboBox.SelectedValue)
+            ' The list is refilled after the delete so the combo no longer offers the removed
+            ' formula.
+            FormulasTableAdapter.Fill(Me.RentaPRLDataSet.Formulas)
+        End If
+    End Sub
+End Class

@@ -1,0 +1,86 @@
+Public Class FormGrupo
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        'Esconder form
+        Form1.Enabled = True
+        Me.Close()
+
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        If TextBoxGrupo.Text = "" Then
+            MsgBox("Debe introducir un grupo")
+            '------------------------------------------------NO CERRAR FORM
+        Else
+            Form1.GastosTableAdapter.ActualizarGrupo(TextBoxGrupo.Text, Form1.DataGridView1Gastos.CurrentRow.Cells(0).Value)
+            ' The data is reloaded before rentabilidad() so the figures use the new group.
+            Form1.GastosTableAdapter.Fill(Form1.RentaPRLDataSet.Gastos)
+            rentabilidad()
+            'Esconder form
+            Form1.Enabled = True
+            Me.Close()
+        End If
+    End Sub
+End Class
+
+Public Class FormHorasPersona
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        'Esconder form
+        Form1.Enabled = True
+        Me.Close()
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        ' Empty or non-numeric input shows a message and leaves the dialog open.
+        If TextBoxHorasPersona.Text = "" Or Not IsNumeric(TextBoxHorasPersona.Text) Then
+            MsgBox("Debe introducir un número")
+            '------------------------------------------------NO CERRAR FORM
+        Else
+            '/---------------------------------------------------------------------------------
+            'Declaración variables
+            Dim CurrentID As Integer
+            Dim Factor, Costehora, Costetotal As Decimal
+            Dim horaspersona As Decimal
+            '---------------------------------------------------------------------------------
+            'Selección ID
+            CurrentID = Form1.DataGridView1Gastos.CurrentRow.Cells(0).Value
+            '---------------------------------------------------------------------------------
+            'Activo Paso
+            Factor = 0
+            If Not IsDBNull(Form1.DataGridView1Gastos.CurrentRow.Cells(6).Value) Then
+                Factor = Form1.DataGridView1Gastos.CurrentRow.Cells(6).Value
+            End If
+
+            'coste hora
+            horaspersona = TextBoxHorasPersona.Text
+            Costehora = 0
+            If Not IsDBNull(Form1.DataGridView1Gastos.CurrentRow.Cells(10).Value) Then
+                Costehora = Form1.DataGridView1Gastos.CurrentRow.Cells(10).Value
+            End If
+            ' Null cells count as zero, so a missing factor or hourly cost gives a total of 0.
+            ' Example: 10 hours × 25 × 1.2 = 300.
+            Costetotal = horaspersona * Costehora * Factor
+            ' The ID was read before Fill, so both updates hit the row selected when Ok was
+            ' pressed.
+            Form1.GastosTableAdapter.ActualizarHorasPersona(TextBoxHorasPersona.Text, CurrentID)
+            Form1.GastosTableAdapter.ActualizarCosteTotal(Costetotal, CurrentID)
+            '---------------------------------------------------------------------------------
+            Form1.GastosTableAdapter.Fill(Form1.RentaPRLDataSet.Gastos)
+            ' Fill rebinds the grid, so the edited row is found again by the ID in column 0 and
+            ' selected; only the first match is used.
+            For Each row As DataGridViewRow In Form1.DataGridView1Gastos.Rows
+                If CurrentID = row.Cells(0).Value Then
+                    Form1.DataGridView1Gastos.Rows(row.Index).Selected = True
+                    Exit For
+                End If
+            Next
+            rentabilidad()
+            '---------------------------------------------------------------------------------
+            'Esconder form
+            Form1.Enabled = True
+            Me.Close()
+        End If
+
+    End Sub
+End Class
