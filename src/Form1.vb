@@ -94,6 +94,13 @@ Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' INFORME opens the report of the selected row as a click on its Informe column does.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        datag_principal1_CellContentClick(datag_principal1, New DataGridViewCellEventArgs(datag_principal1.Columns.Count - 1, datag_principal1.CurrentCellAddress.Y))
+    End Sub
+
     Private Sub datag_principal2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles datag_principal2.CellContentClick
         If e.ColumnIndex = datag_principal2.Columns.Count - 1 Then
             Try

@@ -84,3 +84,80 @@ Public Class FormHorasPersona
 
     End Sub
 End Class
+
+Public Class FormConcepto
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        Form1.Enabled = True
+        Me.Close()
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        If TextBoxConcepto.Text = "" Then
+            MsgBox("Debe introducir un concepto")
+        Else
+            Form1.GastosTableAdapter.ActualizarConcepto(TextBoxConcepto.Text, Form1.DataGridView1Gastos.CurrentRow.Cells(0).Value)
+            Form1.GastosTableAdapter.Fill(Form1.RentaPRLDataSet.Gastos)
+            rentabilidad()
+            Form1.Enabled = True
+            Me.Close()
+        End If
+    End Sub
+End Class
+
+Public Class FormCosteHora
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        Form1.Enabled = True
+        Me.Close()
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        If TextBoxCosteHora.Text = "" Or Not IsNumeric(TextBoxCosteHora.Text) Then
+            MsgBox("Debe introducir un número")
+        Else
+            Dim CurrentID As Integer = Form1.DataGridView1Gastos.CurrentRow.Cells(0).Value
+            Dim personas, horaspersona As Decimal
+            ' Null cells count as zero, as in FormHorasPersona.
+            If Not IsDBNull(Form1.DataGridView1Gastos.CurrentRow.Cells(6).Value) Then
+                personas = Form1.DataGridView1Gastos.CurrentRow.Cells(6).Value
+            End If
+            If Not IsDBNull(Form1.DataGridView1Gastos.CurrentRow.Cells(8).Value) Then
+                horaspersona = Form1.DataGridView1Gastos.CurrentRow.Cells(8).Value
+            End If
+            Dim Costehora As Decimal = TextBoxCosteHora.Text
+            Form1.GastosTableAdapter.ActualizarCosteHora(Costehora, CurrentID)
+            Form1.GastosTableAdapter.ActualizarCosteTotal(personas * horaspersona * Costehora, CurrentID)
+            Form1.GastosTableAdapter.Fill(Form1.RentaPRLDataSet.Gastos)
+            For Each row As DataGridViewRow In Form1.DataGridView1Gastos.Rows
+                If CurrentID = row.Cells(0).Value Then
+                    Form1.DataGridView1Gastos.Rows(row.Index).Selected = True
+                    Exit For
+                End If
+            Next
+            rentabilidad()
+            Form1.Enabled = True
+            Me.Close()
+        End If
+    End Sub
+End Class
+
+Public Class FormCosteTotal
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        Form1.Enabled = True
+        Me.Close()
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        If TextBoxCosteTotal.Text = "" Or Not IsNumeric(TextBoxCosteTotal.Text) Then
+            MsgBox("Debe introducir un número")
+        Else
+            Form1.GastosTableAdapter.ActualizarCosteTotal(TextBoxCosteTotal.Text, Form1.DataGridView1Gastos.CurrentRow.Cells(0).Value)
+            Form1.GastosTableAdapter.Fill(Form1.RentaPRLDataSet.Gastos)
+            rentabilidad()
+            Form1.Enabled = True
+            Me.Close()
+        End If
+    End Sub
+End Class
