@@ -14,6 +14,17 @@ Public Class Form1
         ' This selects the company whose IdEmpresa equals idEmpresa, so the child grids show its
         ' rows.
         EmpresasBindingSource.Position = EmpresasBindingSource.Find("idempresa", idEmpresa)
+        ' Under Mono a relation's BindingSource loses its DataMember while the form initializes and
+        ' follows its parent only once it is set again, after the companies are loaded.
+        EmpresasprincipalBindingSource.DataMember = "Empresas_principal"
+        EmpresasGastosBindingSource.DataMember = "Empresas_Gastos"
+        PuestosBindingSource.DataMember = "Empresas_puestos"
+        ' The grids map their columns when they bind, so they bind again to the company's rows.
+        For Each grid In {datag_principal1, datag_principal2, DataGridView1Gastos}
+            Dim source = grid.DataSource
+            grid.DataSource = Nothing
+            grid.DataSource = source
+        Next
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_AñadirEmpresa.Click

@@ -11,6 +11,8 @@ Public Class FormNuevoPuesto
 
 
         EmpresasBindingSource.Position = EmpresasBindingSource.Find("idempresa", Form1.EmpresaCombo.SelectedValue)
+        ' Set again for Mono, as in Form1_Load.
+        EmpresaspuestosBindingSource.DataMember = "Empresas_puestos"
         PuestoComboBox1.Text = ""
         PuestoComboBox1.Focus()
 
