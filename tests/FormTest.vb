@@ -41,6 +41,17 @@ Public MustInherit Class FormTest
         Return Forms.Form1
     End Function
 
+    ''' <summary>Selects the row of the grid and clicks the content of one of its cells, as a user does.</summary>
+    Protected Shared Sub Pulsar(grid As DataGridView, fila As Integer, columna As Integer)
+        grid.CurrentCell = grid.Rows(fila).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        grid.GetType().GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(columna, fila)})
+    End Sub
+
+    ''' <summary>Adds a value of the indicator to the history of a main row.</summary>
+    Protected Shared Sub Valor(idPrincipal As Integer, idEmpresa As Integer, valor As Double, fecha As Date)
+        Call New HistoricoTableAdapter().InsertarValor(idPrincipal, valor, fecha, idEmpresa, 0, 1, 0, 1, 0)
+    End Sub
+
     ''' <summary>Runs the action, answering each message box it shows with the given button; returns their texts.</summary>
     Protected Shared Function Answering(result As DialogResult, action As Action) As List(Of String)
         Dim shown As New List(Of String)
