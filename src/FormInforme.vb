@@ -55,6 +55,7 @@ Public Class FormInforme
         Me.HistoricoBindingSource.RemoveFilter()
 
         Me.HistoricoBindingSource.Filter = "idindicador='" & Form1.datag_principal1.CurrentRow.Cells(16).Value & "' And idempresa='" & Form1.datag_principal1.CurrentRow.Cells(1).Value & "'"
+        Chart1.Series("Evolución").Points.Clear()
         Call hacerchart()
 
     End Sub

@@ -13,7 +13,8 @@ Public Class rentaPRLDataSet
     Public ReadOnly Property principal As DataTable = AddTable("principal", "Id", "IdEmpresa", "Empresa", "IdPuesto", "Puesto", "IdRiesgo", "Riesgo",
         "IdNivelRiesgo", "NivelRiesgo", "IdMedida", "Medida", "Coste:Decimal", "IdIndicador", "Indicador", "CosteUnitario:Double", "Formula",
         "Frecuencia", "Responsable", "Fecha:DateTime", "Total:Double", "CosteIndicadorTotal:Double")
-    Public ReadOnly Property Historico As DataTable = AddTable("Historico", "Id", "IdPrincipal", "Valor:Double", "Fecha:DateTime", "IdEmpresa",
+    ' Lower case as FormInforme sorts by them: Mono's BindingSource.Sort matches names by case.
+    Public ReadOnly Property Historico As DataTable = AddTable("Historico", "Id", "IdPrincipal", "valor:Double", "fecha:DateTime", "IdEmpresa",
         "IdMedida", "IdPuesto", "IdRiesgo", "IdIndicador", "IdNivelRiesgo")
     Public ReadOnly Property Gastos As DataTable = AddTable("Gastos", "Id", "IdEmpresa", "Grupo de coste", "Concepto", "Personas implicadas:Int32",
         "Horas/Persona:Decimal", "Coste/Hora:Decimal", "Coste Total:Decimal")

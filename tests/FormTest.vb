@@ -47,9 +47,9 @@ Public MustInherit Class FormTest
         grid.GetType().GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(columna, fila)})
     End Sub
 
-    ''' <summary>Adds a value of the indicator to the history of a main row.</summary>
-    Protected Shared Sub Valor(idPrincipal As Integer, idEmpresa As Integer, valor As Double, fecha As Date)
-        Call New HistoricoTableAdapter().InsertarValor(idPrincipal, valor, fecha, idEmpresa, 0, 1, 0, 1, 0)
+    ''' <summary>Adds a value of indicator 1 to the history of a main row of the first company, whose position has the row's Id.</summary>
+    Protected Shared Sub Valor(idPrincipal As Integer, valor As Double, fecha As Date)
+        Call New HistoricoTableAdapter().InsertarValor(idPrincipal, valor, fecha, 1, 0, idPrincipal, 0, 1, 0)
     End Sub
 
     ''' <summary>Runs the action, answering each message box it shows with the given button; returns their texts.</summary>

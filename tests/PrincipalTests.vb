@@ -169,7 +169,7 @@ Public Class PrincipalTests
 
     <Fact>
     Public Sub DeletingARowRemovesItAndItsHistory()
-        Valor(2, 1, 5, Today)
+        Valor(2, 5, Today)
         Answering(DialogResult.Yes, Sub() Pulsar(form1.datag_principal1, 1, 28))
 
         Assert.Equal({"Peón"}, form1.datag_principal1.Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells(4).Value))
