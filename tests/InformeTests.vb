@@ -22,9 +22,12 @@ Public Class InformeTests
 
     <Fact>
     Public Sub ReportPlotsTheRowsHistoryInDateOrder()
+        Call New principalTableAdapter().ActualizarFecha(febrero, 2)
+        form1.PrincipalTableAdapter.Fill(form1.RentaPRLDataSet.principal)
         Pulsar(form1.datag_principal1, 1, 29)
 
         Assert.False(form1.Enabled)
+        Assert.Equal({febrero.ToOADate()}, Forms.FormInforme.Chart1.ChartAreas(0).AxisX.StripLines.Select(Function(l) l.IntervalOffset))
         Assert.Equal({New With {Key .Fecha = enero, Key .Valor = 3.0}, New With {Key .Fecha = febrero, Key .Valor = 5.0}, New With {Key .Fecha = marzo, Key .Valor = 7.0}}, Puntos())
         Assert.Equal("Evolución del indicador 'Bajas' en la empresa 'Alfa'", Forms.FormInforme.Label1.Text)
     End Sub

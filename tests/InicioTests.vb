@@ -33,6 +33,15 @@ Public Class AbrirEmpresaTests
     End Sub
 
     <Fact>
+    Public Sub OpeningOrModifyingWithoutACompanyAsksForOne()
+        Forms.Inicio.Show()
+
+        Assert.Equal({"Debe seleccionar una empresa"}, Messages(Sub() Forms.Inicio.Button1.PerformClick()))
+        Assert.Equal({"Debe seleccionar una empresa"}, Messages(Sub() Forms.Inicio.Button3.PerformClick()))
+        Assert.True(Forms.Inicio.Visible And Forms.Inicio.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub BackButtonReturnsToInicio()
         Dim form1 = Abrir(NuevaEmpresa("Alfa", "Peón"))
 
