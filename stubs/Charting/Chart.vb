@@ -103,14 +103,15 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             MyBase.OnPaint(e)
             Dim plot As New Rectangle(30, 10, Width - 40, Height - 40)
             For Each area In ChartAreas
-                Dim points = Series.Where(Function(s) s.ChartArea = area.Name).SelectMany(Function(s) s.Points).ToList()
+                Dim plotted = Series.Where(Function(s) s.ChartArea = area.Name AndAlso s.Points.Count > 0).ToList()
+                Dim points = plotted.SelectMany(Function(s) s.Points).ToList()
                 Dim xs = points.Select(Function(p) p.XValue).Concat(area.AxisX.StripLines.Select(Function(s) s.IntervalOffset)).ToList()
                 Dim ys = points.Select(Function(p) p.YValues(0)).Concat({0.0}).ToList()
                 If xs.Count = 0 Then Continue For
                 Dim minX = xs.Min(), maxX = xs.Max(), minY = ys.Min(), maxY = ys.Max()
                 Dim toX = Function(x As Double) CSng(plot.Left + If(maxX = minX, plot.Width / 2, (x - minX) / (maxX - minX) * plot.Width))
                 Dim toY = Function(y As Double) CSng(plot.Bottom - If(maxY = minY, 0, (y - minY) / (maxY - minY) * plot.Height))
-                For Each s In Series.Where(Function(serie) serie.ChartArea = area.Name AndAlso serie.Points.Count > 0)
+                For Each s In plotted
                     Dim outline As New List(Of PointF) From {New PointF(toX(s.Points(0).XValue), toY(0))}
                     outline.AddRange(s.Points.Select(Function(p) New PointF(toX(p.XValue), toY(p.YValues(0)))))
                     outline.Add(New PointF(toX(s.Points(s.Points.Count - 1).XValue), toY(0)))
