@@ -25,6 +25,9 @@ Public Class Form1
             grid.DataSource = Nothing
             grid.DataSource = source
         Next
+        ' Under Mono the combo does not follow a position that is already the current one (the
+        ' first company), so it is set to the company too.
+        EmpresaCombo.SelectedValue = idEmpresa
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_AñadirEmpresa.Click
@@ -109,7 +112,12 @@ Public Class Form1
     ''' INFORME opens the report of the selected row as a click on its Informe column does.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        datag_principal1_CellContentClick(datag_principal1, New DataGridViewCellEventArgs(datag_principal1.Columns.Count - 1, datag_principal1.CurrentCellAddress.Y))
+        ' A company without rows has no indicator to report.
+        If datag_principal1.CurrentRow Is Nothing Then
+            MsgBox("Para ver el informe es necesario introducir un indicador")
+        Else
+            datag_principal1_CellContentClick(datag_principal1, New DataGridViewCellEventArgs(datag_principal1.Columns.Count - 1, datag_principal1.CurrentCellAddress.Y))
+        End If
     End Sub
 
     Private Sub datag_principal2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles datag_principal2.CellContentClick

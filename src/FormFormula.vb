@@ -42,6 +42,8 @@ Public Class FormFormula
         ' Text is bound to the list, so loading would show the first formula; clearing it makes
         ' the user pick or type one.
         FormulaComboBox.Text = ""
+        ' Under Mono the first formula stays selected, and choosing it again would not set the text.
+        FormulaComboBox.SelectedIndex = -1
     End Sub
 
     Private Sub FormulasBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

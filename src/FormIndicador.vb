@@ -30,6 +30,8 @@ Public Class FormIndicador
             CheckBox1.Enabled = True
             Button6.Enabled = True
             IndicadoresComboBox.Text = ""
+            ' Under Mono the first indicator stays selected, and choosing it would not set the text.
+            IndicadoresComboBox.SelectedIndex = -1
             TextBoxCoste.Text = ""
         Else
             IndicadoresBindingSource.Position = IndicadoresBindingSource.Find("Id", Form1.datag_principal1.CurrentRow.Cells(16).Value)

@@ -4,6 +4,8 @@
 Public Class FormNuevoPuesto
 
     Private Sub FormNuevoPuesto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' Set again for Mono, as in Form1_Load, while the lists are still empty.
+        EmpresaspuestosBindingSource.DataMember = "Empresas_puestos"
         PuestosTableAdapter.Fill(RentaPRLDataSet.puestos)
         PuestosTableAdapter.Fill(RentaPRLDataSet.puestos)
         EmpresasTableAdapter.Fill(RentaPRLDataSet.Empresas)
@@ -11,8 +13,6 @@ Public Class FormNuevoPuesto
 
 
         EmpresasBindingSource.Position = EmpresasBindingSource.Find("idempresa", Form1.EmpresaCombo.SelectedValue)
-        ' Set again for Mono, as in Form1_Load.
-        EmpresaspuestosBindingSource.DataMember = "Empresas_puestos"
         PuestoComboBox1.Text = ""
         PuestoComboBox1.Focus()
 

@@ -62,7 +62,8 @@ Public Class EmpresaTests
 
     <Fact>
     Public Sub NewPositionAddsItsMainRow()
-        Dim form1 = Abrir(NuevaEmpresa("Alfa", "Peón"))
+        Dim form1 = Abrir(NuevaEmpresa("Alfa", "Peón", "Soldador"))
+        NuevaEmpresa("Beta")
 
         form1.Button7.PerformClick()
         Dim dialogo = Forms.FormNuevoPuesto
@@ -71,7 +72,7 @@ Public Class EmpresaTests
 
         Assert.True(form1.Enabled)
         Dim filas = form1.datag_principal1.Rows.Cast(Of DataGridViewRow)()
-        Assert.Equal({"Peón", "Gruista"}, filas.Select(Function(f) f.Cells(4).Value))
+        Assert.Equal({"Peón", "Soldador", "Gruista"}, filas.Select(Function(f) f.Cells(4).Value))
         Dim puesto = dialogo.RentaPRLDataSet.puestos.Select("Puesto = 'Gruista'")(0)
         Assert.Equal(puesto("Id"), filas.Last().Cells(3).Value)
     End Sub

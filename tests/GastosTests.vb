@@ -6,6 +6,7 @@ Public Class GastosTests
 
     Public Sub New()
         NuevaEmpresa("Alfa", "Peón")
+        NuevaEmpresa("Beta")
         Dim gastos As New GastosTableAdapter()
         gastos.NuevoGasto(1, "Formación", 2, 3, 20, 120, "Personal")
         gastos.NuevoGasto(1, "Guantes", 0, 0, 30, 30, "Personal")
@@ -50,6 +51,8 @@ Public Class GastosTests
         Dim nuevo = Gasto(3)
         Assert.Equal({"Extintores", "Material", 0, 75D, 75D}, {nuevo("Concepto"), nuevo("Grupo de coste"), nuevo("Personas implicadas"), nuevo("Coste/Hora"), nuevo("Coste Total")})
         Assert.Equal(1, New GastosDisponiblesTableAdapter().AveriguarSiExisteGasto("Extintores"))
+        Assert.Equal(1, form1.EmpresaCombo.SelectedValue)
+        Assert.Equal("Extintores", form1.DataGridView1Gastos.Rows(2).Cells(4).Value)
     End Sub
 
     <Fact>

@@ -13,6 +13,7 @@ Public Class InformeTests
         Valor(2, 5, febrero)
         ' Another row's value of another indicator, which the report leaves out.
         Call New HistoricoTableAdapter().InsertarValor(1, 100, febrero, 1, 0, 1, 0, 2, 0)
+        NuevaEmpresa("Beta")
         form1 = Abrir(1)
     End Sub
 
@@ -34,6 +35,14 @@ Public Class InformeTests
 
     <Fact>
     Public Sub InformeButtonOpensTheReportOfTheSelectedRowOnlyWhenItHasAnIndicator()
+        form1.EmpresaCombo.SelectedValue = 2
+        Settle()
+        Assert.Equal({"Para ver el informe es necesario introducir un indicador"}, Messages(Sub() form1.Button4.PerformClick()))
+        Assert.Empty(Application.OpenForms.OfType(Of FormInforme)())
+        Assert.True(form1.Enabled)
+        form1.EmpresaCombo.SelectedValue = 1
+        Settle()
+
         form1.datag_principal1.CurrentCell = form1.datag_principal1.Rows(0).Cells(4)
         Assert.Equal({"Para ver el informe es necesario introducir un indicador"}, Messages(Sub() form1.Button4.PerformClick()))
         Assert.Empty(Application.OpenForms.OfType(Of FormInforme)())

@@ -42,6 +42,17 @@ Public Class AbrirEmpresaTests
     End Sub
 
     <Fact>
+    Public Sub Form1ShowsItsRightPartWhole()
+        ' Nuevo Gasto, the cost group's total and Resultado lie at the right of Panel3, which cuts off what lies beyond it.
+        Dim form1 = Abrir(NuevaEmpresa("Alfa", "Peón"))
+
+        For Each control As Control In {form1.Button8, form1.GroupBox5, form1.ResultadoTxtBox}
+            Dim bounds = form1.Panel3.RectangleToClient(control.Parent.RectangleToScreen(control.Bounds))
+            Assert.True(form1.Panel3.ClientRectangle.Contains(bounds), control.Name)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub BackButtonReturnsToInicio()
         Dim form1 = Abrir(NuevaEmpresa("Alfa", "Peón"))
 

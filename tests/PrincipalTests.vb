@@ -95,6 +95,14 @@ Public Class PrincipalTests
         Assert.Equal(-120.0, Guardado("CosteUnitario"))
         Assert.Equal(1, New IndicadoresTableAdapter().AveriguarSiExisteIndicador("Bajas"))
         Assert.Equal(1, Guardado("IdIndicador"))
+
+        ' Choosing the indicator from the list for the other row links the same one.
+        Pulsar(form1.datag_principal1, 0, 19)
+        Forms.FormIndicador.IndicadoresComboBox.SelectedIndex = 0
+        Forms.FormIndicador.TextBoxCoste.Text = "120"
+        Forms.FormIndicador.Button1.PerformClick()
+        Dim otra = form1.RentaPRLDataSet.principal.Select("Id = 1")(0)
+        Assert.Equal({"Bajas", 1}, {otra("Indicador"), otra("IdIndicador")})
     End Sub
 
     <Fact>
@@ -104,10 +112,11 @@ Public Class PrincipalTests
         Forms.FormFormula.Button1.PerformClick()
         Pulsar(form1.datag_principal1, 0, 21)
         Dim dialogo = Forms.FormFormula
-        dialogo.FormulaComboBox.Text = "Días de baja x coste"
-        dialogo.Button1.PerformClick()
+        dialogo.FormulaComboBox.SelectedIndex = 0
+        Assert.Empty(Messages(Sub() dialogo.Button1.PerformClick()))
 
         Assert.Equal("Días de baja x coste", Guardado("Formula"))
+        Assert.Equal("Días de baja x coste", form1.RentaPRLDataSet.principal.Select("Id = 1")(0)("Formula"))
         Assert.Equal(1, New FormulasTableAdapter().AveriguarSiExisteFormula("Días de baja x coste"))
 
         Pulsar(form1.datag_principal1, 0, 21)

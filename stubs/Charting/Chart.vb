@@ -29,7 +29,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property MajorGrid As New Grid
         Public ReadOnly Property MinorGrid As New Grid With {.Enabled = False}
         Public ReadOnly Property MajorTickMark As New TickMark
-        Public ReadOnly Property StripLines As New Collection(Of StripLine)
+        Public ReadOnly Property StripLines As New ObservableCollection(Of StripLine)
     End Class
 
     Public Class ChartArea3DStyle
@@ -49,7 +49,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class DataPointCollection
-        Inherits Collection(Of DataPoint)
+        Inherits ObservableCollection(Of DataPoint)
 
         ''' <summary>Dates are kept as OLE Automation numbers, as the X axis takes them.</summary>
         Public Sub AddXY(xValue As Object, yValue As Object)
@@ -69,6 +69,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class NamedCollection(Of T)
         Inherits Collection(Of T)
         Private ReadOnly nameSelector As Func(Of T, String)
+        ''' <summary>Called with each element added, so the chart can follow what it holds.</summary>
+        Friend Added As Action(Of T)
 
         Public Sub New(nameSelector As Func(Of T, String))
             Me.nameSelector = nameSelector
@@ -79,6 +81,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 Return Me.First(Function(element) nameSelector(element) = name)
             End Get
         End Property
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            Added(item)
+        End Sub
     End Class
 
     Public Class Chart
@@ -91,6 +98,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Sub New()
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
             BackColor = Color.White
+            ' It redraws itself when a series' points or an area's strip lines change.
+            Series.Added = Sub(s) AddHandler s.Points.CollectionChanged, Sub() Invalidate()
+            ChartAreas.Added = Sub(a) AddHandler a.AxisX.StripLines.CollectionChanged, Sub() Invalidate()
         End Sub
 
         Public Sub BeginInit() Implements Global.System.ComponentModel.ISupportInitialize.BeginInit
