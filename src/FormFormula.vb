@@ -53,7 +53,7 @@ Public Class FormFormula
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        If FormulaComboBox.SelectedValue = -1 Then
+        If FormulaComboBox.SelectedValue Is Nothing Then
             MsgBox("Debe seleccionar una fórmula para poder borrarla")
         Else
             FormulasTableAdapter.BorrarFormula(FormulaComboBox.SelectedValue)

@@ -42,7 +42,7 @@ Public Class FormFrecuencia
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        If FrecuenciaComboBox.SelectedValue = -1 Then
+        If FrecuenciaComboBox.SelectedValue Is Nothing Then
             MsgBox("Debe seleccionar una frecuencia para poder borrarla")
         Else
             FrecuenciaTableAdapter.BorrarFrecuencia(FrecuenciaComboBox.SelectedValue)

@@ -25,8 +25,8 @@ Public Class FormGastos
         Dim horas_persona As Decimal
         Dim idempresa As Integer? = Nothing
 
-        ' A SelectedValue of -1 is treated as no concept or group chosen.
-        If (GastoComboBox.SelectedValue = -1) Or (GrupoCombo.SelectedValue = -1) Then
+        ' An empty concept or group is treated as none chosen; a typed one is added to its list below.
+        If (GastoComboBox.Text = "") Or (GrupoCombo.Text = "") Then
             MsgBox("Debe introducir como mínimo el concepto del gasto y el grupo al que pertenece")
         Else
             Dim personas_implicadas As Integer = 0
@@ -149,7 +149,7 @@ Public Class FormGastos
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        If GastoComboBox.SelectedValue = -1 Then
+        If GastoComboBox.SelectedValue Is Nothing Then
             MsgBox("Debe seleccionar un concepto para poder borrarlo")
         Else
             ' Deletes by Id (the combo's ValueMember), then refills so the combo no longer lists
@@ -180,7 +180,7 @@ Public Class FormGastos
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        If GrupoCombo.SelectedValue = -1 Then
+        If GrupoCombo.SelectedValue Is Nothing Then
             MsgBox("Debe seleccionar un Grupo de Coste para poder borrarlo")
         Else
             GrupoDeCosteTableAdapter.BorrarGrupo(GrupoCombo.SelectedValue)

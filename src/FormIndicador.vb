@@ -8,7 +8,7 @@ Public Class FormIndicador
     End Sub
     'Borrar datos
     Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
-        If IndicadoresComboBox.SelectedValue = -1 Then
+        If IndicadoresComboBox.SelectedValue Is Nothing Then
             MsgBox("Debe seleccionar un indicador para poder borrarlo")
         Else
             Me.IndicadoresTableAdapter.BorrarIndicador(IndicadoresComboBox.SelectedValue)
@@ -50,7 +50,7 @@ Public Class FormIndicador
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim coste As Double
-        If IndicadoresComboBox.SelectedValue = -1 Then
+        If IndicadoresComboBox.Text = "" Then
             MsgBox("Debe seleccionar o redactar un riesgo/condición de trabajo antes de añadirlo")
             Exit Sub
         ElseIf TextBoxCoste.Text = "" Or IsNumeric(TextBoxCoste.Text) = False Then

@@ -39,7 +39,7 @@ Public Class FormInforme
         Me.HistoricoBindingSource.RemoveFilter()
 
         ' Both bounds are strict, so values dated exactly at either picker's value are left out.
-        Me.HistoricoBindingSource.Filter = "fecha>'" & DateTimePicker1.Value & "' And fecha<'" & DateTimePicker2.Value & "' And idindicador='" & Form1.datag_principal1.CurrentRow.Cells(16).Value & "'And idempresa='" & Form1.datag_principal1.CurrentRow.Cells(1).Value & "'"
+        Me.HistoricoBindingSource.Filter = "fecha>'" & DateTimePicker1.Value & "' And fecha<'" & DateTimePicker2.Value & "' And idindicador='" & Form1.datag_principal1.CurrentRow.Cells(16).Value & "'And idempresa='" & Form1.datag_principal1.CurrentRow.Cells(1).Value & "' And idPuesto='" & Form1.datag_principal1.CurrentRow.Cells(3).Value & "'"
 
         Chart1.Series("Evolución").Points.Clear()
 
@@ -54,7 +54,7 @@ Public Class FormInforme
 
         Me.HistoricoBindingSource.RemoveFilter()
 
-        Me.HistoricoBindingSource.Filter = "idindicador='" & Form1.datag_principal1.CurrentRow.Cells(16).Value & "' And idempresa='" & Form1.datag_principal1.CurrentRow.Cells(1).Value & "'"
+        Me.HistoricoBindingSource.Filter = "idindicador='" & Form1.datag_principal1.CurrentRow.Cells(16).Value & "' And idempresa='" & Form1.datag_principal1.CurrentRow.Cells(1).Value & "' And idPuesto='" & Form1.datag_principal1.CurrentRow.Cells(3).Value & "'"
         Chart1.Series("Evolución").Points.Clear()
         Call hacerchart()
 
@@ -135,7 +135,7 @@ Public Class FormInforme
 
                 Me.HistoricoBindingSource.RemoveFilter()
 
-                Me.HistoricoBindingSource.Filter = "idindicador='" & Form1.datag_principal1.CurrentRow.Cells(16).Value & "'"
+                Me.HistoricoBindingSource.Filter = "idindicador='" & Form1.datag_principal1.CurrentRow.Cells(16).Value & "' And idempresa='" & Form1.datag_principal1.CurrentRow.Cells(1).Value & "' And idPuesto='" & Form1.datag_principal1.CurrentRow.Cells(3).Value & "'"
 
                 Me.HistoricoBindingSource.MoveFirst()
 

@@ -11,7 +11,7 @@ Public Class FormMedidasPreventivas
     End Sub
 
     Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
-        If Me.MedidasComboBox.SelectedValue = -1 Then
+        If Me.MedidasComboBox.SelectedValue Is Nothing Then
             MsgBox("Debe seleccionar una medida preventiva para poder borrarla")
         Else
             Me.MedidasPRLTableAdapter.BorrarMedida(Me.MedidasComboBox.SelectedValue)
@@ -22,7 +22,7 @@ Public Class FormMedidasPreventivas
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If Me.MedidasComboBox.SelectedValue = -1 Then
+        If Me.MedidasComboBox.Text = "" Then
             MsgBox("Debe seleccionar o redactar un riesgo/condición de trabajo antes de añadirlo")
         Else
             ' A measure with the same text is inserted only once. An existing one is reused as it

@@ -279,8 +279,8 @@ Module Module1
         Application.DoEvents()
         Dim costegastos As Decimal = 0
         For cont2 As Integer = 0 To Form1.DataGridView1Gastos.Rows.Count - 1
-            ' Here expenses are read from column 10 of the expenses grid.
-            costegastos = Form1.DataGridView1Gastos.Rows(cont2).Cells(10).Value + costegastos
+            ' Column 12 of the expenses grid is Coste Total, as in rentabilidad.
+            costegastos = Form1.DataGridView1Gastos.Rows(cont2).Cells(12).Value + costegastos
         Next
         Form1.GastosTxtBox.Text = costegastos
         Form1.GastosTxtBox.Text = (Format((Form1.GastosTxtBox.Text), "Currency"))

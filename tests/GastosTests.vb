@@ -22,6 +22,7 @@ Public Class GastosTests
     Public Sub NewExpenseWithPeopleAddsItsConceptAndGroupToTheLists()
         form1.Button8.PerformClick()
         Dim dialogo = Forms.FormGastos
+        Assert.Equal({"Debe introducir como mínimo el concepto del gasto y el grupo al que pertenece"}, Messages(Sub() dialogo.Button1.PerformClick()))
         dialogo.GastoComboBox.Text = "Reconocimiento médico"
         dialogo.GrupoCombo.Text = "Salud"
         dialogo.CheckBox1.Checked = True
@@ -65,6 +66,11 @@ Public Class GastosTests
 
         Assert.Equal(0, New GastosDisponiblesTableAdapter().AveriguarSiExisteGasto("Extintores"))
         Assert.Equal(0, New GrupoDeCosteTableAdapter().AveriguarSiExisteGrupo("Material"))
+        Assert.Equal({"Debe seleccionar un concepto para poder borrarlo", "Debe seleccionar un Grupo de Coste para poder borrarlo"},
+                     Messages(Sub()
+                                  Forms.FormGastos.Button6.PerformClick()
+                                  Forms.FormGastos.Button3.PerformClick()
+                              End Sub))
     End Sub
 
     <Fact>

@@ -11,8 +11,9 @@ Public Class InformeTests
         Valor(2, 7, marzo)
         Valor(2, 3, enero)
         Valor(2, 5, febrero)
-        ' Another row's value of another indicator, which the report leaves out.
+        ' Another row's value of another indicator, and of the same indicator, which the report leaves out.
         Call New HistoricoTableAdapter().InsertarValor(1, 100, febrero, 1, 0, 1, 0, 2, 0)
+        Valor(1, 9, febrero)
         NuevaEmpresa("Beta")
         form1 = Abrir(1)
     End Sub
@@ -78,6 +79,7 @@ Public Class InformeTests
         informe.Button4.PerformClick()
 
         Assert.Equal({3.0, 6.0, 7.0}, informe.RentaPRLDataSet.Historico.Select("IdPrincipal = 2", "Fecha").Select(Function(r) r("Valor")))
+        Assert.Equal({3.0, 6.0, 7.0}, Puntos().Select(Function(p) p.Valor))
     End Sub
 
     <Fact>

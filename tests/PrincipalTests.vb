@@ -59,6 +59,8 @@ Public Class PrincipalTests
     Public Sub PreventiveMeasureIsSavedAndAddedToTheListOnce()
         Call New MedidasPRLTableAdapter().InsertMedida("Barandillas")
         Pulsar(form1.datag_principal1, 1, 13)
+        Forms.FormMedidasPreventivas.MedidasComboBox.Text = ""
+        Assert.Equal({"Debe seleccionar o redactar un riesgo/condición de trabajo antes de añadirlo"}, Messages(Sub() Forms.FormMedidasPreventivas.Button1.PerformClick()))
         Forms.FormMedidasPreventivas.MedidasComboBox.Text = "Arnés"
         Forms.FormMedidasPreventivas.Button1.PerformClick()
 
@@ -86,6 +88,8 @@ Public Class PrincipalTests
     Public Sub TickedIndicatorIsSavedWithANegativeUnitCost()
         Pulsar(form1.datag_principal1, 1, 19)
         Dim dialogo = Forms.FormIndicador
+        dialogo.TextBoxCoste.Text = "120"
+        Assert.Equal({"Debe seleccionar o redactar un riesgo/condición de trabajo antes de añadirlo"}, Messages(Sub() dialogo.Button1.PerformClick()))
         dialogo.IndicadoresComboBox.Text = "Bajas"
         dialogo.TextBoxCoste.Text = "120"
         dialogo.CheckBox1.Checked = True
@@ -112,6 +116,7 @@ Public Class PrincipalTests
         Forms.FormFormula.Button1.PerformClick()
         Pulsar(form1.datag_principal1, 0, 21)
         Dim dialogo = Forms.FormFormula
+        Assert.Equal({"Debe seleccionar una fórmula para poder borrarla"}, Messages(Sub() dialogo.Button3.PerformClick()))
         dialogo.FormulaComboBox.SelectedIndex = 0
         Assert.Empty(Messages(Sub() dialogo.Button1.PerformClick()))
 
@@ -128,6 +133,7 @@ Public Class PrincipalTests
     <Fact>
     Public Sub FrequencyIsSaved()
         Pulsar(form1.datag_principal1, 1, 23)
+        Assert.Equal({"Debe seleccionar una frecuencia para poder borrarla"}, Messages(Sub() Forms.FormFrecuencia.Button6.PerformClick()))
         Forms.FormFrecuencia.FrecuenciaComboBox.Text = "Mensual"
         Forms.FormFrecuencia.Button1.PerformClick()
 

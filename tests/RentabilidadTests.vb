@@ -36,12 +36,14 @@ Public Class RentabilidadTests
         principal.ActualizarCoste(10, 1)
         Valor(1, 3, New Date(Today.Year, 1, 15))
         Valor(1, 5, New Date(Today.Year, 1, 20))
+        Call New GastosTableAdapter().NuevoGasto(1, "Formación", 2, 1, 5, 10, "Personal")
         Dim form1 = Abrir(1)
 
         rentabilidadreducida()
 
         Dim fila = form1.datag_principal2.Rows(0)
         Assert.Equal({4.0, 40.0, 30.0}, {fila.Cells(4).Value, fila.Cells(16).Value, fila.Cells(18).Value})
+        Assert.Equal(Format(10D, "Currency"), form1.GastosTxtBox.Text)
         Assert.Equal(Color.LightGreen, form1.ResultadoTxtBox.BackColor)
     End Sub
 End Class
