@@ -62,9 +62,9 @@ Public Class FormInforme
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        Dim idanterior As Integer
-        Dim variacion As Integer
-        Dim idactual As Integer
+        Dim idMedida As Integer
+        Dim idNivelRiesgo As Integer
+        Dim idRiesgo As Integer
         If ValorTextBox.Text = "" Then
             MsgBox("Debe introducir un valor")
         Else
@@ -77,24 +77,24 @@ Public Class FormInforme
                 If HistoricoTableAdapter.AveriguarSiExisteDatoPorFecha(FechaDateTimePicker.Value.Date, Form1.datag_principal1.CurrentRow.Cells(16).Value, Form1.datag_principal1.CurrentRow.Cells(0).Value) = 0 Then
                     ' A null cell in the main grid is stored as 0, never passed on as DBNull.
                     If IsDBNull(Form1.datag_principal1.CurrentRow.Cells(11).Value) Then
-                        idanterior = 0
+                        idMedida = 0
                     Else
-                        idanterior = Form1.datag_principal1.CurrentRow.Cells(11).Value
+                        idMedida = Form1.datag_principal1.CurrentRow.Cells(11).Value
                     End If
 
                     If IsDBNull(Form1.datag_principal1.CurrentRow.Cells(5).Value) Then
-                        idactual = 0
+                        idRiesgo = 0
                     Else
-                        idactual = Form1.datag_principal1.CurrentRow.Cells(5).Value
+                        idRiesgo = Form1.datag_principal1.CurrentRow.Cells(5).Value
                     End If
 
                     If IsDBNull(Form1.datag_principal1.CurrentRow.Cells(8).Value) Then
-                        variacion = 0
+                        idNivelRiesgo = 0
                     Else
-                        variacion = Form1.datag_principal1.CurrentRow.Cells(8).Value
+                        idNivelRiesgo = Form1.datag_principal1.CurrentRow.Cells(8).Value
                     End If
 
-                    Me.HistoricoTableAdapter.InsertarValor(Form1.datag_principal1.CurrentRow.Cells(0).Value, ValorTextBox.Text, FechaDateTimePicker.Value.Date, Form1.datag_principal1.CurrentRow.Cells(1).Value, idanterior, Form1.datag_principal1.CurrentRow.Cells(3).Value, idactual, Form1.datag_principal1.CurrentRow.Cells(16).Value, variacion)
+                    Me.HistoricoTableAdapter.InsertarValor(Form1.datag_principal1.CurrentRow.Cells(0).Value, ValorTextBox.Text, FechaDateTimePicker.Value.Date, Form1.datag_principal1.CurrentRow.Cells(1).Value, idMedida, Form1.datag_principal1.CurrentRow.Cells(3).Value, idRiesgo, Form1.datag_principal1.CurrentRow.Cells(16).Value, idNivelRiesgo)
                     ' ClearBeforeFill is on, so this reload replaces the whole table and brings in
                     ' the new row. The filter and sort are then set again.
                     Me.HistoricoTableAdapter.Fill(Me.RentaPRLDataSet.Historico)
