@@ -10,21 +10,12 @@ Public Class FormFormula
             MsgBox("Debe introducir una fórmula")
         Else
             'meto la fórmula en la tabla de fórmulas
-            Dim existe As Boolean?, z As Boolean?
-            Dim y As Integer?
-            Dim x As Integer = 0
-
-
-            y = FormulasTableAdapter.AveriguarSiExisteFormula(FormulaComboBox.Text)
-            ' The second = is a comparison, so z is True only when the lookup returns 0; a Nothing
-            ' result makes z Nothing and skips the insert.
-            z = y = x
-            existe = z
-            If existe = True Then
+            ' A count of zero means the formula is new, so it is added to the list.
+            If FormulasTableAdapter.AveriguarSiExisteFormula(FormulaComboBox.Text) = 0 Then
                 FormulasTableAdapter.NuevaFormula(FormulaComboBox.Text)
             End If
 
-            ' This updates the measure in the row currently selected in Form1's grid, keyed by
+            ' This updates the formula in the row currently selected in Form1's grid, keyed by
             ' that row's first cell.
             Form1.PrincipalTableAdapter.ActualizarFormula(FormulaComboBox.Text, Form1.datag_principal1.CurrentRow.Cells(0).Value)
             ' The table is refilled so Form1's grid shows the updated formula.

@@ -10,21 +10,12 @@ Public Class FormFrecuencia
             MsgBox("Debe introducir una Frecuencia")
         Else
             'meto la Frecuencia en la tabla de Frecuencias
-
-            Dim existe As Boolean?, z As Boolean?
-            Dim y As Integer?
-            Dim x As Integer = 0
-
-            y = FrecuenciaTableAdapter.AveriguarSiexisteFrecuencia(FrecuenciaComboBox.Text)
-            ' The second = is a comparison, so z is True only when the lookup returns 0; a Nothing
-            ' result makes z Nothing and skips the insert.
-            z = y = x
-            existe = z
-            If existe = True Then
+            ' A count of zero means the frequency is new, so it is added to the list.
+            If FrecuenciaTableAdapter.AveriguarSiExisteFrecuencia(FrecuenciaComboBox.Text) = 0 Then
                 FrecuenciaTableAdapter.InsertarFrecuencia(FrecuenciaComboBox.Text)
             End If
 
-            ' This updates the measure in the row currently selected in Form1's grid, keyed by
+            ' This updates the frequency in the row currently selected in Form1's grid, keyed by
             ' that row's first cell.
             Form1.PrincipalTableAdapter.ActualizarFrecuencia(FrecuenciaComboBox.Text, Form1.datag_principal1.CurrentRow.Cells(0).Value)
             Form1.PrincipalTableAdapter.Fill(Form1.RentaPRLDataSet.principal)

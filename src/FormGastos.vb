@@ -23,14 +23,12 @@ Public Class FormGastos
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim coste_total, coste_hora As Decimal
         Dim horas_persona As Decimal
-        Dim idempresa As Integer? = Nothing
 
         ' An empty concept or group is treated as none chosen; a typed one is added to its list below.
         If (GastoComboBox.Text = "") Or (GrupoCombo.Text = "") Then
             MsgBox("Debe introducir como mínimo el concepto del gasto y el grupo al que pertenece")
         Else
             Dim personas_implicadas As Integer = 0
-            Dim resultado As Integer
 
             horas_persona = 0
             coste_hora = 0
@@ -65,11 +63,9 @@ Public Class FormGastos
                     Me.GastosTableAdapter.NuevoGasto(Form1.EmpresaCombo.SelectedValue, Me.GastoComboBox.Text, personas_implicadas, horas_persona, coste_hora, coste_total, GrupoCombo.Text)
                     Form1.GastosTableAdapter.Fill(Form1.RentaPRLDataSet.Gastos)
 
-                    resultado = 0
-
                     ' A result of 0 means the typed concept is not yet in GastosDisponibles, so it
                     ' is inserted and the list is reloaded.
-                    If GastosDisponiblesTableAdapter.AveriguarSiExisteGasto(GastoComboBox.Text) = resultado Then
+                    If GastosDisponiblesTableAdapter.AveriguarSiExisteGasto(GastoComboBox.Text) = 0 Then
 
                         Me.GastosDisponiblesTableAdapter.InsertarGasto(Me.GastoComboBox.Text)
                         Me.GastosDisponiblesTableAdapter.Fill(Me.RentaPRLDataSet.GastosDisponibles)
@@ -78,11 +74,10 @@ Public Class FormGastos
                     End If
 
                     'Comprobamos si el grupo existe y si no lo insertamos en la base de datos
-                    resultado = 0
 
                     ' Same check for the group: a typed group that does not exist yet is added to
                     ' GrupoDeCoste.
-                    If GrupoDeCosteTableAdapter.AveriguarSiExisteGrupo(GrupoCombo.Text) = resultado Then
+                    If GrupoDeCosteTableAdapter.AveriguarSiExisteGrupo(GrupoCombo.Text) = 0 Then
 
                         Me.GrupoDeCosteTableAdapter.InsertarGrupo(Me.GrupoCombo.Text)
                         Me.GrupoDeCosteTableAdapter.Fill(Me.RentaPRLDataSet.GrupoDeCoste)
@@ -111,10 +106,7 @@ Public Class FormGastos
                     Me.GastosTableAdapter.NuevoGasto(Form1.EmpresaCombo.SelectedValue, Me.GastoComboBox.Text, personas_implicadas, horas_persona, coste_hora, coste_total, GrupoCombo.Text)
                     Form1.GastosTableAdapter.Fill(Form1.RentaPRLDataSet.Gastos)
 
-                    resultado = 0
-
-
-                    If GastosDisponiblesTableAdapter.AveriguarSiExisteGasto(GastoComboBox.Text) = resultado Then
+                    If GastosDisponiblesTableAdapter.AveriguarSiExisteGasto(GastoComboBox.Text) = 0 Then
 
                         Me.GastosDisponiblesTableAdapter.InsertarGasto(Me.GastoComboBox.Text)
                         Me.GastosDisponiblesTableAdapter.Fill(Me.RentaPRLDataSet.GastosDisponibles)
@@ -123,9 +115,7 @@ Public Class FormGastos
                     End If
 
                     'Comprobamos si el grupo existe y si no lo insertamos en la base de datos
-                    resultado = 0
-
-                    If GrupoDeCosteTableAdapter.AveriguarSiExisteGrupo(GrupoCombo.Text) = resultado Then
+                    If GrupoDeCosteTableAdapter.AveriguarSiExisteGrupo(GrupoCombo.Text) = 0 Then
 
                         Me.GrupoDeCosteTableAdapter.InsertarGrupo(Me.GrupoCombo.Text)
                         Me.GrupoDeCosteTableAdapter.Fill(Me.RentaPRLDataSet.GrupoDeCoste)

@@ -62,8 +62,7 @@ Public Class FormIndicador
             coste = coste * -1
         End If
         ' A count of zero means the typed text is a new indicator, inserted before linking.
-        Dim bool As Boolean? = IndicadoresTableAdapter.AveriguarSiExisteIndicador(IndicadoresComboBox.Text) = 0
-        If bool = True Then
+        If IndicadoresTableAdapter.AveriguarSiExisteIndicador(IndicadoresComboBox.Text) = 0 Then
             IndicadoresTableAdapter.InsertIndicador(IndicadoresComboBox.Text, coste)
             Me.IndicadoresTableAdapter.Fill(Me.RentaPRLDataSet.Indicadores)
             ' Moving to the last row sets the SelectedValue read below; DoEvents lets the combo

@@ -307,7 +307,7 @@ Namespace rentaPRLDataSetTableAdapters
         Public Sub New()
             MyBase.New("Frecuencia", "Frecuencia")
         End Sub
-        Public Function AveriguarSiexisteFrecuencia(frecuencia As String) As Integer
+        Public Function AveriguarSiExisteFrecuencia(frecuencia As String) As Integer
             Return Count(frecuencia)
         End Function
         Public Sub InsertarFrecuencia(frecuencia As String)

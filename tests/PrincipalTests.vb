@@ -138,7 +138,7 @@ Public Class PrincipalTests
         Forms.FormFrecuencia.Button1.PerformClick()
 
         Assert.Equal("Mensual", Guardado("Frecuencia"))
-        Assert.Equal(1, New FrecuenciaTableAdapter().AveriguarSiexisteFrecuencia("Mensual"))
+        Assert.Equal(1, New FrecuenciaTableAdapter().AveriguarSiExisteFrecuencia("Mensual"))
     End Sub
 
     <Fact>
