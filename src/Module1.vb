@@ -5,7 +5,6 @@ Module Module1
     ''' then marks the contract date with a red strip line.
     ''' </summary>
     Public Sub hacerchart()
-        Dim colorIndex As Integer = 0
         For rowIndex As Integer = 0 To FormInforme.HistóricoDataGridView.Rows.Count - 1
             Dim fecha As Date
             ' Declared Integer, so a fractional value is rounded before it is plotted.
@@ -74,23 +73,23 @@ Module Module1
             Form1.HistoricoBindingSource.Filter =
             String.Format("Fecha >= '" & DateSerial(Form1.DateTimePicker1.Value.Year, 1, 1) & "' And Fecha <= '" & DateSerial(Form1.DateTimePicker1.Value.Year, 12, 31) & "' And IdPrincipal= '" & Form1.datag_principal2.Rows(x).Cells(19).Value & "'")
             Dim costemensual As Double
-            Dim costetotal As Double
-            Dim costedelaño As Double
-            Dim costemedio As Double
+            Dim numerovalores As Double
+            Dim sumadelaño As Double
+            Dim costeanual As Double
             Try
-                ' costetotal is a count of entries, not a cost. If the client has no entries that
+                ' numerovalores counts the entries. If the client has no entries that
                 ' year, the sum is DBNull and the Catch leaves columns 16 and 17 unchanged.
-                costedelaño = Form1.RentaPRLDataSet.Historico.Compute("sum(valor)", Form1.HistoricoBindingSource.Filter)
-                costetotal = Form1.RentaPRLDataSet.Historico.Compute("count(valor)", Form1.HistoricoBindingSource.Filter)
+                sumadelaño = Form1.RentaPRLDataSet.Historico.Compute("sum(valor)", Form1.HistoricoBindingSource.Filter)
+                numerovalores = Form1.RentaPRLDataSet.Historico.Compute("count(valor)", Form1.HistoricoBindingSource.Filter)
                 ' Yearly sum times the factor in column 18 of datag_principal1. Example: sum 1200,
                 ' count 12, factor 1.5 gives column 17 = 1800 and column 16 = 150.
-                costemedio = (CDbl(Form1.RentaPRLDataSet.Historico.Compute("sum(valor)", Form1.HistoricoBindingSource.Filter)) * Form1.datag_principal1.Rows(x).Cells(18).Value)
-                If costemedio <> 0 Then
-                    Form1.datag_principal2.Rows(x).Cells(17).Value = costemedio
+                costeanual = (CDbl(Form1.RentaPRLDataSet.Historico.Compute("sum(valor)", Form1.HistoricoBindingSource.Filter)) * Form1.datag_principal1.Rows(x).Cells(18).Value)
+                If costeanual <> 0 Then
+                    Form1.datag_principal2.Rows(x).Cells(17).Value = costeanual
                 Else
                     Form1.datag_principal2.Rows(x).Cells(17).Value = 0
                 End If
-                costemensual = (costedelaño / costetotal) * Form1.datag_principal1.Rows(x).Cells(18).Value
+                costemensual = (sumadelaño / numerovalores) * Form1.datag_principal1.Rows(x).Cells(18).Value
                 If costemensual <> 0 Then
                     Form1.datag_principal2.Rows(x).Cells(16).Value = costemensual
                 Else
@@ -117,11 +116,9 @@ Module Module1
 
             Else
                 If Form1.datag_principal2.Rows(colorIndex1).Cells(18).Value > 0 Then
-                    Dim color1 As [Color] = [Color].LightGreen
-                    Form1.datag_principal2.Rows(colorIndex1).Cells(18).Style.BackColor = color1
+                    Form1.datag_principal2.Rows(colorIndex1).Cells(18).Style.BackColor = Color.LightGreen
                 Else
-                    Dim color1 As [Color] = [Color].LightPink
-                    Form1.datag_principal2.Rows(colorIndex1).Cells(18).Style.BackColor = color1
+                    Form1.datag_principal2.Rows(colorIndex1).Cells(18).Style.BackColor = Color.LightPink
                 End If
             End If
         Next
@@ -131,11 +128,9 @@ Module Module1
                 Continue For
             Else
                 If Form1.datag_principal1.Rows(colorIndex2).Cells(18).Value > 0 Then
-                    Dim color2 As [Color] = [Color].LightGreen
-                    Form1.datag_principal2.Rows(colorIndex2).Cells(3).Style.BackColor = color2
+                    Form1.datag_principal2.Rows(colorIndex2).Cells(3).Style.BackColor = Color.LightGreen
                 Else
-                    Dim color2 As [Color] = [Color].LightPink
-                    Form1.datag_principal2.Rows(colorIndex2).Cells(3).Style.BackColor = color2
+                    Form1.datag_principal2.Rows(colorIndex2).Cells(3).Style.BackColor = Color.LightPink
                 End If
             End If
 
@@ -211,12 +206,12 @@ Module Module1
         Form1.HistoricoBindingSource.Filter =
         String.Format("Fecha >= '" & DateSerial(Form1.DateTimePicker1.Value.Year, 1, 1) & "' And Fecha <= '" & DateSerial(Form1.DateTimePicker1.Value.Year, 12, 31) & "' And IdPrincipal= '" & Form1.datag_principal2.CurrentRow.Cells(19).Value & "'")
         Dim costemensual As Double
-        Dim costetotal As Double
-        Dim costedelaño As Double
+        Dim numerovalores As Double
+        Dim sumadelaño As Double
         Try
-            costedelaño = Form1.RentaPRLDataSet.Historico.Compute("sum(valor)", Form1.HistoricoBindingSource.Filter)
-            costetotal = Form1.RentaPRLDataSet.Historico.Compute("count(valor)", Form1.HistoricoBindingSource.Filter)
-            costemensual = ((costedelaño / costetotal) * Form1.datag_principal1.CurrentRow.Cells(18).Value)
+            sumadelaño = Form1.RentaPRLDataSet.Historico.Compute("sum(valor)", Form1.HistoricoBindingSource.Filter)
+            numerovalores = Form1.RentaPRLDataSet.Historico.Compute("count(valor)", Form1.HistoricoBindingSource.Filter)
+            costemensual = ((sumadelaño / numerovalores) * Form1.datag_principal1.CurrentRow.Cells(18).Value)
 
 
             If costemensual <> 0 Then
@@ -242,11 +237,9 @@ Module Module1
 
             Else
                 If Form1.datag_principal2.Rows(colorIndex1).Cells(18).Value > 0 Then
-                    Dim color1 As [Color] = [Color].LightGreen
-                    Form1.datag_principal2.Rows(colorIndex1).Cells(18).Style.BackColor = color1
+                    Form1.datag_principal2.Rows(colorIndex1).Cells(18).Style.BackColor = Color.LightGreen
                 Else
-                    Dim color1 As [Color] = [Color].LightPink
-                    Form1.datag_principal2.Rows(colorIndex1).Cells(18).Style.BackColor = color1
+                    Form1.datag_principal2.Rows(colorIndex1).Cells(18).Style.BackColor = Color.LightPink
                 End If
             End If
         Next
@@ -255,11 +248,9 @@ Module Module1
                 Continue For
             Else
                 If Form1.datag_principal1.Rows(colorIndex2).Cells(18).Value > 0 Then
-                    Dim color2 As [Color] = [Color].LightGreen
-                    Form1.datag_principal2.Rows(colorIndex2).Cells(3).Style.BackColor = color2
+                    Form1.datag_principal2.Rows(colorIndex2).Cells(3).Style.BackColor = Color.LightGreen
                 Else
-                    Dim color2 As [Color] = [Color].LightPink
-                    Form1.datag_principal2.Rows(colorIndex2).Cells(3).Style.BackColor = color2
+                    Form1.datag_principal2.Rows(colorIndex2).Cells(3).Style.BackColor = Color.LightPink
                 End If
             End If
 
