@@ -30,7 +30,7 @@ Public Class Form1
         EmpresaCombo.SelectedValue = idEmpresa
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_AñadirEmpresa.Click
+    Private Sub btn_AñadirEmpresa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_AñadirEmpresa.Click
         My.Forms.Inicio.Show()
         Me.Close()
     End Sub
@@ -143,7 +143,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_filtrarAño.Click
+    Private Sub btn_filtrarAño_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_filtrarAño.Click
         rentabilidad()
     End Sub
 

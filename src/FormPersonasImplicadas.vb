@@ -17,22 +17,22 @@ Public Class FormPersonasImplicadas
             id = Form1.DataGridView1Gastos.CurrentRow.Cells(0).Value
             Dim personas As Integer
             personas = TextBoxPersonasImplicadas.Text
-            Dim d As Decimal
-            Dim tiempo As Decimal
+            Dim horaspersona As Decimal
+            Dim costehora As Decimal
             Dim total As Decimal
 
             ' A null cell counts as zero, which makes the total zero.
-            d = 0
+            horaspersona = 0
             If IsDBNull(Form1.DataGridView1Gastos.CurrentRow.Cells(8).Value) = False Then
-                d = Form1.DataGridView1Gastos.CurrentRow.Cells(8).Value
+                horaspersona = Form1.DataGridView1Gastos.CurrentRow.Cells(8).Value
             End If
-            tiempo = 0
+            costehora = 0
             If IsDBNull(Form1.DataGridView1Gastos.CurrentRow.Cells(10).Value) = False Then
-                tiempo = Form1.DataGridView1Gastos.CurrentRow.Cells(10).Value
+                costehora = Form1.DataGridView1Gastos.CurrentRow.Cells(10).Value
             End If
 
             ' For example, 20 × 1.5 × 4 people gives 120.
-            total = d * tiempo * personas
+            total = horaspersona * costehora * personas
             Form1.GastosTableAdapter.ActualizarPersonasImplicadas(TextBoxPersonasImplicadas.Text, id)
             Form1.GastosTableAdapter.ActualizarCosteTotal(total, id)
             Form1.GastosTableAdapter.Fill(Form1.RentaPRLDataSet.Gastos)

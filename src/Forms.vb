@@ -40,16 +40,16 @@ Public Class FormHorasPersona
             '/---------------------------------------------------------------------------------
             'Declaración variables
             Dim CurrentID As Integer
-            Dim Factor, Costehora, Costetotal As Decimal
+            Dim personas, Costehora, Costetotal As Decimal
             Dim horaspersona As Decimal
             '---------------------------------------------------------------------------------
             'Selección ID
             CurrentID = Form1.DataGridView1Gastos.CurrentRow.Cells(0).Value
             '---------------------------------------------------------------------------------
-            'Activo Paso
-            Factor = 0
+            'personas implicadas
+            personas = 0
             If Not IsDBNull(Form1.DataGridView1Gastos.CurrentRow.Cells(6).Value) Then
-                Factor = Form1.DataGridView1Gastos.CurrentRow.Cells(6).Value
+                personas = Form1.DataGridView1Gastos.CurrentRow.Cells(6).Value
             End If
 
             'coste hora
@@ -58,9 +58,9 @@ Public Class FormHorasPersona
             If Not IsDBNull(Form1.DataGridView1Gastos.CurrentRow.Cells(10).Value) Then
                 Costehora = Form1.DataGridView1Gastos.CurrentRow.Cells(10).Value
             End If
-            ' Null cells count as zero, so a missing factor or hourly cost gives a total of 0.
-            ' Example: 10 hours × 25 × 1.2 = 300.
-            Costetotal = horaspersona * Costehora * Factor
+            ' Null cells count as zero, so a missing number of people or hourly cost gives a total
+            ' of 0. Example: 10 hours × 25 × 2 people = 500.
+            Costetotal = horaspersona * Costehora * personas
             ' The ID was read before Fill, so both updates hit the row selected when Ok was
             ' pressed.
             Form1.GastosTableAdapter.ActualizarHorasPersona(TextBoxHorasPersona.Text, CurrentID)
