@@ -83,7 +83,7 @@ Module Module1
                 numerovalores = Form1.RentaPRLDataSet.Historico.Compute("count(valor)", Form1.HistoricoBindingSource.Filter)
                 ' Yearly sum times the factor in column 18 of datag_principal1. Example: sum 1200,
                 ' count 12, factor 1.5 gives column 17 = 1800 and column 16 = 150.
-                costeanual = (CDbl(Form1.RentaPRLDataSet.Historico.Compute("sum(valor)", Form1.HistoricoBindingSource.Filter)) * Form1.datag_principal1.Rows(x).Cells(18).Value)
+                costeanual = sumadelaño * Form1.datag_principal1.Rows(x).Cells(18).Value
                 If costeanual <> 0 Then
                     Form1.datag_principal2.Rows(x).Cells(17).Value = costeanual
                 Else
